@@ -2,6 +2,8 @@ Public Class Main
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MasterTableAdapter.Fill(Me.FM09DataSet1.Master)
+        ' Mono drops the relation that InitializeComponent sets before LandBindingSource is ready.
+        Me.LandMasterBindingSource.DataMember = "Land_Master"
         Me.LandTableAdapter.Fill(Me.FM09DataSet1.Land)
 
     End Sub

@@ -1,0 +1,16 @@
+Public NotInheritable Class AboutBox1
+
+    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Title, version, copyright and description come from the assembly's attributes.
+        Me.Text = "Info über " & My.Application.Info.Title
+        Me.LabelTitle.Text = My.Application.Info.Title
+        Me.LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+        Me.LabelCopyright.Text = My.Application.Info.Copyright
+        Me.LabelDescription.Text = My.Application.Info.Description
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
+End Class
