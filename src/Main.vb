@@ -43,7 +43,7 @@ Public Class Main
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Entrance, goal and match-preview music all go under the main folder in TextBox4, and
         ' they are named by EditorID rather than by the short name.
-        SaveFileDialog2.InitialDirectory = TextBox4.Text & "\user\songs\stadiumentry "
+        SaveFileDialog2.InitialDirectory = TextBox4.Text & "\user\songs\stadiumentry"
         SaveFileDialog2.FileName = EditorIDLabel1.Text
         SaveFileDialog2.Filter = ".mp3 |*.mp3"
         SaveFileDialog2.AddExtension = True
