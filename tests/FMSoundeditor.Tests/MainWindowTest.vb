@@ -2,15 +2,18 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Opens the main window as the program does (the default instance My.Forms.Main, shown, so that
-''' Main_Load fills it) on a fresh copy of the shipped database, and closes every window afterwards.
+''' Main_Load fills it) on a fresh copy of the shipped database, and afterwards closes every window
+''' and deletes the test's folders.
 ''' </summary>
 Public MustInherit Class MainWindowTest
     Implements IDisposable
 
-    Protected ReadOnly Folder As String = NewFolder()
+    Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Protected ReadOnly Folder As String
     Protected ReadOnly Main As Global.FM_Soundeditor.Main
 
     Protected Sub New()
+        Folder = NewFolder()
         File.Copy(Path.Combine(Path.GetDirectoryName(GetType(MainWindowTest).Assembly.Location), "FM09.db"), Path.Combine(Folder, "FM09.db"))
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
         Main = Global.FM_Soundeditor.My.MyProject.Forms.Main
@@ -18,8 +21,8 @@ Public MustInherit Class MainWindowTest
         Application.DoEvents()
     End Sub
 
-    Protected Shared Function NewFolder() As String
-        Dim result As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Protected Function NewFolder() As String
+        Dim result As String = Path.Combine(Root, Path.GetRandomFileName())
         Directory.CreateDirectory(result)
         Return result
     End Function
@@ -57,5 +60,6 @@ Public MustInherit Class MainWindowTest
         Global.FM_Soundeditor.My.MyProject.Forms.Form1 = Nothing
         Global.FM_Soundeditor.My.MyProject.Forms.AboutBox1 = Nothing
         Global.FM_Soundeditor.My.MyProject.Forms.Main = Nothing
+        Directory.Delete(Root, True)
     End Sub
 End Class

@@ -18,7 +18,8 @@ Public Class SoundFileTests
     <Fact>
     Public Sub J4_ChosenWavLandsInTextBox1()
         Dim wav As String = MakeFile("chant.wav")
-        Answer("Open", wav)
+        Main.OpenFileDialog1.InitialDirectory = Path.GetDirectoryName(wav) ' the folder the user browses to
+        Answer("Open", "chant.wav")
         Main.Button1.PerformClick()
         Assert.Equal(wav, Main.TextBox1.Text)
     End Sub
@@ -53,7 +54,8 @@ Public Class SoundFileTests
     <Fact>
     Public Sub J9_ChosenMp3LandsInTextBox2()
         Dim mp3 As String = MakeFile("song.mp3")
-        Answer("Open", mp3)
+        Main.OpenFileDialog2.InitialDirectory = Path.GetDirectoryName(mp3) ' the folder the user browses to
+        Answer("Open", "song.mp3")
         Main.Button2.PerformClick()
         Assert.Equal(mp3, Main.TextBox2.Text)
     End Sub
