@@ -13,6 +13,7 @@ Namespace FM09DataSet1TableAdapters
         Protected Sub New(ByVal selectCommand As String)
             MyBase.New
             Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter(selectCommand, Global.FM_Soundeditor.My.MySettings.Default.FM09ConnectionString)
+            'The builder hooks itself into the adapter and makes its commands when rows are written.
             Dim builder As New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
         End Sub
 
