@@ -28,9 +28,6 @@ Namespace FM09DataSet1TableAdapters
         End Function
 
         Friend Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
-            If (dataRows.Length = 0) Then
-                Return 0
-            End If
             Return Me._adapter.Update(dataRows)
         End Function
     End Class
