@@ -493,7 +493,7 @@ Partial Class Main
         '
         'NameComboBox
         '
-        Me.NameComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "Name", True))
+        Me.NameComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LandMasterBindingSource, "Name", True))
         Me.NameComboBox.DataSource = Me.LandMasterBindingSource
         Me.NameComboBox.DisplayMember = "Name"
         Me.NameComboBox.Location = New System.Drawing.Point(55, 118)

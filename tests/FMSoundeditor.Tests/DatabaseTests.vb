@@ -26,6 +26,19 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub J2_ChoosingAClubRenamesNoClub()
+        Main.LandComboBox.SelectedIndex = 2
+        Main.NameComboBox.Focus()
+        Main.NameComboBox.SelectedIndex = 1
+        Main.TextBox1.Focus()
+        Application.DoEvents()
+
+        Assert.Equal("FC Barcelona", Main.NameComboBox.Text)
+        Assert.Equal("FC Bayern München", Main.FM09DataSet1.Master.Single(Function(r) r.EditorID = "1001").Name)
+        Assert.Equal("FC Barcelona", Main.FM09DataSet1.Master.Single(Function(r) r.EditorID = "3002").Name)
+    End Sub
+
+    <Fact>
     Public Sub J15_SaveWritesChangedAddedAndDeletedRowsToTheDatabase()
         Dim data As Global.FM_Soundeditor.FM09DataSet1 = Main.FM09DataSet1
         data.Land(0).Land = "BRD"
