@@ -279,8 +279,7 @@ Partial Class Main
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Dokumente und Einstellungen\benutzer\Eigene Dateien\Visual Studio 2008\Proje" & _
-            "cts\FM-Soundeditor1\FM-Soundeditor1\fm-soundeditor.chm"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "fm-soundeditor.chm")
         '
         'Label5
         '
