@@ -29,9 +29,21 @@ Public Class Main
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             ' Copies only on OK; the source is whatever path TextBox1 holds at this moment.
-            FileCopy(TextBox1.Text, SaveFileDialog1.FileName)
+            CopyFile(TextBox1.Text, SaveFileDialog1.FileName)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Copies the chosen file; when it cannot be copied (none chosen, or gone), says so instead of
+    ''' ending the program.
+    ''' </summary>
+    Private Sub CopyFile(ByVal source As String, ByVal destination As String)
+        Try
+            FileCopy(source, destination)
+        Catch ex As Exception
+            MsgBox("Die Datei konnte nicht kopiert werden." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -48,7 +60,7 @@ Public Class Main
         SaveFileDialog2.Filter = ".mp3 |*.mp3"
         SaveFileDialog2.AddExtension = True
         If SaveFileDialog2.ShowDialog() = DialogResult.OK Then
-            FileCopy(TextBox2.Text, SaveFileDialog2.FileName)
+            CopyFile(TextBox2.Text, SaveFileDialog2.FileName)
         End If
 
     End Sub
@@ -59,7 +71,7 @@ Public Class Main
         SaveFileDialog3.Filter = ".mp3 |*.mp3"
         SaveFileDialog3.AddExtension = True
         If SaveFileDialog3.ShowDialog() = DialogResult.OK Then
-            FileCopy(TextBox2.Text, SaveFileDialog3.FileName)
+            CopyFile(TextBox2.Text, SaveFileDialog3.FileName)
         End If
     End Sub
 
@@ -79,7 +91,7 @@ Public Class Main
         SaveFileDialog4.Filter = ".mp3 |*.mp3"
         SaveFileDialog4.AddExtension = True
         If SaveFileDialog4.ShowDialog() = DialogResult.OK Then
-            FileCopy(TextBox2.Text, SaveFileDialog4.FileName)
+            CopyFile(TextBox2.Text, SaveFileDialog4.FileName)
         End If
     End Sub
 

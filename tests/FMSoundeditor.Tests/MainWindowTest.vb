@@ -38,14 +38,14 @@ Public MustInherit Class MainWindowTest
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialog that the program opens: types fileName into its file name box
-    ''' when one is given, then clicks the button with the given text.
+    ''' Answers the next modal dialog that the program opens with a button of the given text: types
+    ''' fileName into its file name box when one is given, then clicks that button.
     ''' </summary>
     Protected Shared Sub Answer(ByVal button As String, Optional ByVal fileName As String = Nothing)
         Dim timer As New Timer With {.Interval = 500}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Controls.OfType(Of Button)().Any(Function(b) b.Text = button))
                 If dialog Is Nothing Then Return
                 timer.Dispose()
                 If fileName IsNot Nothing Then

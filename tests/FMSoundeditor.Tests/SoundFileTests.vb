@@ -44,6 +44,19 @@ Public Class SoundFileTests
     End Sub
 
     <Fact>
+    Public Sub J6_J11_SavingWithNoFileLoadedSaysSoAndCopiesNothing()
+        Main.TextBox3.Text = NewFolder()
+        Main.TextBox4.Text = NewFolder()
+        For Each button As Button In New Button() {Main.Button4, Main.Button5}
+            Answer("Save")
+            Answer("OK") ' the message that nothing could be copied
+            button.PerformClick()
+        Next
+        Assert.Empty(Directory.GetFiles(Main.TextBox3.Text, "*", SearchOption.AllDirectories))
+        Assert.Empty(Directory.GetFiles(Main.TextBox4.Text, "*", SearchOption.AllDirectories))
+    End Sub
+
+    <Fact>
     Public Sub J8_ChosenMainFolderLandsInTextBox4()
         Main.FolderBrowserDialog2.SelectedPath = Folder
         Answer("OK")
