@@ -11,10 +11,9 @@ Public Class Main
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         OpenFileDialog1.Filter = ".wav |*.wav"
-        OpenFileDialog1.ShowDialog()
-        ' The dialog result is not checked, so on Cancel TextBox1 keeps the dialog's previous
-        ' FileName, which is empty at first.
-        TextBox1.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.Text = OpenFileDialog1.FileName
+        End If
     End Sub
 
 
@@ -48,8 +47,9 @@ Public Class Main
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
             OpenFileDialog2.Filter = ".mp3 |*.mp3"
-            OpenFileDialog2.ShowDialog()
-            TextBox2.Text = OpenFileDialog2.FileName
+            If OpenFileDialog2.ShowDialog() = DialogResult.OK Then
+                TextBox2.Text = OpenFileDialog2.FileName
+            End If
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -139,13 +139,15 @@ Public Class Main
     End Sub
 
     Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        FolderBrowserDialog1.ShowDialog()
-        TextBox3.Text = FolderBrowserDialog1.SelectedPath
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox3.Text = FolderBrowserDialog1.SelectedPath
+        End If
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        FolderBrowserDialog2.ShowDialog()
-        TextBox4.Text = FolderBrowserDialog2.SelectedPath
+        If FolderBrowserDialog2.ShowDialog() = DialogResult.OK Then
+            TextBox4.Text = FolderBrowserDialog2.SelectedPath
+        End If
     End Sub
 
     Private Sub AxWindowsMediaPlayer2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxWindowsMediaPlayer2.Enter
